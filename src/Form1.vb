@@ -91,9 +91,9 @@ Public Class Form1
         ''Allocate memory Unmanaged, change array of structs to list for Marshael manipulation
         option_list.pOptions = Marshal.AllocHGlobal(option_size * 3)
         ''sets pOptions pointer and increments (To move the pointer down the list)
-        Marshal.StructureToPtr(options(0), option_list.pOptions, False)
-        Marshal.StructureToPtr(options(1), option_list.pOptions + option_size, False)
-        Marshal.StructureToPtr(options(2), option_list.pOptions + option_size * 2, False)
+        Marshal.StructureToPtr(options(0), New IntPtr(option_list.pOptions), False)
+        Marshal.StructureToPtr(options(1), New IntPtr(option_list.pOptions + option_size), False)
+        Marshal.StructureToPtr(options(2), New IntPtr(option_list.pOptions + option_size * 2), False)
 
         If option_list.pOptions = IntPtr.Zero Then
             Debug.Print("Failed to allocate memory in SetConnectionOptions()")
@@ -157,7 +157,7 @@ Public Class Form1
 
         option_list.pOptions = Marshal.AllocHGlobal(Marshal.SizeOf(options(0)))
 
-        Marshal.StructureToPtr(options(0), option_list.pOptions, False)
+        Marshal.StructureToPtr(options(0), New IntPtr(option_list.pOptions), False)
         If option_list.pOptions = IntPtr.Zero Then
             Debug.Print("Failed to allocate memory in DisableConnectionProxy()")
             DisableConnectionProxy = False
