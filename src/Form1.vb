@@ -203,7 +203,7 @@ Public Class Form1
     End Sub
 
     Private Sub FghToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FghToolStripMenuItem.Click
-        Form5.Show()
+        Form2.Show()
     End Sub
 
     Private Sub cmdieproxyan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdieproxyan.Click
@@ -224,9 +224,9 @@ Public Class Form1
         ' FileClose without arguments closes every file opened with FileOpen.
         FileClose()
 
-        Form5.Opacity = 0
+        Form2.Opacity = 0
 
-        Form5.Show()
+        Form2.Show()
 
         secure = Form2.txtsecure.Text
         ftp = Form2.txtftp.Text

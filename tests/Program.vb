@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The program reads and writes its files in Application.StartupPath, which in a test run is the
 ''' folder of the test host; these helpers put a proxyip.txt there and pump the form's events.

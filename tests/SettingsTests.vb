@@ -1,0 +1,63 @@
+Public Class SettingsTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Forms.Form2.Close()
+        Forms.Form1.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MenuEinstellungenOpensTheSettingsForm()
+        WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
+        Forms.Form1.Show()
+
+        Forms.Form1.FghToolStripMenuItem.PerformClick()
+
+        Assert.True(Forms.Form2.Visible)
+        Assert.Equal("10.0.0.5", Forms.Form2.txtip.Text)
+    End Sub
+
+    <Theory>
+    <InlineData(True, False)>
+    <InlineData(False, True)>
+    Public Sub SavedSettingsComeBackAndHideTheUncheckedGroup(ByVal netzwerk As Boolean, ByVal proxy As Boolean)
+        WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
+        Dim form1 = Forms.Form1
+        form1.Show()
+        Dim einstellungen = Forms.Form2
+        einstellungen.Show()
+        Dim felder = {einstellungen.txtproxy, einstellungen.txtip, einstellungen.txtsubnet, einstellungen.txtgateway, einstellungen.txtbdns, einstellungen.txtadns,
+                      einstellungen.txtnetzwerkadapter, einstellungen.txtieproxyausnahmen, einstellungen.txtsecure, einstellungen.txtftp, einstellungen.txtsocks}
+        Dim werte = {"proxy:8080", "10.0.0.9", "255.255.0.0", "10.0.0.1", "10.0.0.2", "10.0.0.3", "eth1", "*.local", "secure:443", "ftp:21", "socks:1080"}
+        For i = 0 To felder.Length - 1
+            felder(i).Text = werte(i)
+        Next
+        einstellungen.chknetzwerk.Checked = netzwerk
+        einstellungen.chkproxy.Checked = proxy
+
+        einstellungen.cmdsave.PerformClick()
+
+        Assert.True(einstellungen.IsDisposed)
+        Assert.Equal({"proxy:8080", "10.0.0.9", "255.255.0.0", "10.0.0.1", "10.0.0.2", "10.0.0.3", "eth1", "", "", If(netzwerk, "1", "0"), If(proxy, "1", "0"), "",
+                      "*.local", "secure:443", "ftp:21", "socks:1080"}, File.ReadAllLines(Root & "\proxyip.txt"))
+        form1.einstellungenladen()
+        einstellungen = Forms.Form2
+        felder = {einstellungen.txtproxy, einstellungen.txtip, einstellungen.txtsubnet, einstellungen.txtgateway, einstellungen.txtbdns, einstellungen.txtadns,
+                  einstellungen.txtnetzwerkadapter, einstellungen.txtieproxyausnahmen, einstellungen.txtsecure, einstellungen.txtftp, einstellungen.txtsocks}
+        Assert.Equal(werte, felder.Select(Function(feld) feld.Text))
+        Assert.Equal({netzwerk, proxy}, {einstellungen.chknetzwerk.Checked, einstellungen.chkproxy.Checked})
+        Assert.Equal({netzwerk, proxy}, {form1.grpnetzwerk.Visible, form1.grpproxy.Visible})
+    End Sub
+
+    <Fact>
+    Public Sub PickingAnAdapterCopiesItIntoTheTextBox()
+        WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
+        Forms.Form1.Show()
+        Dim einstellungen = Forms.Form2
+        einstellungen.Show()
+
+        einstellungen.ComboBoxnetzwerkadapter.SelectedIndex = 0
+
+        Assert.Equal(einstellungen.ComboBoxnetzwerkadapter.Items(0), einstellungen.txtnetzwerkadapter.Text)
+    End Sub
+End Class
