@@ -1,4 +1,4 @@
-Public Class LinkTests
+Public Class UeberMenuTests
     <Fact>
     Public Sub BeispielfirmaOpensTheWebSite()
         Dim ausgabe As New StringWriter()
@@ -11,5 +11,14 @@ Public Class LinkTests
         End Try
 
         Assert.Equal("www.beispielfirma.example", ausgabe.ToString.Trim())
+    End Sub
+
+    <Fact>
+    Public Sub HilfeShowsTheHelpTexts()
+        Forms.Form1.ToolStripMenuItem2.PerformClick()
+
+        Assert.True(Forms.Hilfe.Visible)
+        Assert.Equal("Der Proxy im Internet Explorer kann im laufenden Betrieb geändert werden.", Forms.Hilfe.lblie.Text)
+        Forms.Hilfe.Close()
     End Sub
 End Class
