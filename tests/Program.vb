@@ -20,6 +20,12 @@ Module Program
         File.WriteAllLines(Root & "\proxyip.txt", all)
     End Sub
 
+    ''' <summary>The text boxes of Form2 in the order of proxyip.txt, without its empty and check box lines.</summary>
+    Public Function Felder(ByVal einstellungen As Form2) As TextBox()
+        Return {einstellungen.txtproxy, einstellungen.txtip, einstellungen.txtsubnet, einstellungen.txtgateway, einstellungen.txtbdns, einstellungen.txtadns,
+                einstellungen.txtnetzwerkadapter, einstellungen.txtieproxyausnahmen, einstellungen.txtsecure, einstellungen.txtftp, einstellungen.txtsocks}
+    End Function
+
     ''' <summary>Runs the message loop until the condition holds or three seconds have passed.</summary>
     Public Sub Pump(ByVal condition As Func(Of Boolean))
         Dim ende = DateTime.Now.AddSeconds(3)
@@ -29,3 +35,13 @@ Module Program
         Loop
     End Sub
 End Module
+
+''' <summary>Closes the forms that a test has opened, so the next test gets new default instances.</summary>
+Public MustInherit Class FormTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Forms.Form2.Close()
+        Forms.Form1.Close()
+    End Sub
+End Class

@@ -1,10 +1,5 @@
 Public Class SettingsTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Forms.Form2.Close()
-        Forms.Form1.Close()
-    End Sub
+    Inherits FormTests
 
     <Fact>
     Public Sub MenuEinstellungenOpensTheSettingsForm()
@@ -26,11 +21,9 @@ Public Class SettingsTests
         form1.Show()
         Dim einstellungen = Forms.Form2
         einstellungen.Show()
-        Dim felder = {einstellungen.txtproxy, einstellungen.txtip, einstellungen.txtsubnet, einstellungen.txtgateway, einstellungen.txtbdns, einstellungen.txtadns,
-                      einstellungen.txtnetzwerkadapter, einstellungen.txtieproxyausnahmen, einstellungen.txtsecure, einstellungen.txtftp, einstellungen.txtsocks}
         Dim werte = {"proxy:8080", "10.0.0.9", "255.255.0.0", "10.0.0.1", "10.0.0.2", "10.0.0.3", "eth1", "*.local", "secure:443", "ftp:21", "socks:1080"}
-        For i = 0 To felder.Length - 1
-            felder(i).Text = werte(i)
+        For i = 0 To werte.Length - 1
+            Felder(einstellungen)(i).Text = werte(i)
         Next
         einstellungen.chknetzwerk.Checked = netzwerk
         einstellungen.chkproxy.Checked = proxy
@@ -42,9 +35,7 @@ Public Class SettingsTests
                       "*.local", "secure:443", "ftp:21", "socks:1080"}, File.ReadAllLines(Root & "\proxyip.txt"))
         form1.einstellungenladen()
         einstellungen = Forms.Form2
-        felder = {einstellungen.txtproxy, einstellungen.txtip, einstellungen.txtsubnet, einstellungen.txtgateway, einstellungen.txtbdns, einstellungen.txtadns,
-                  einstellungen.txtnetzwerkadapter, einstellungen.txtieproxyausnahmen, einstellungen.txtsecure, einstellungen.txtftp, einstellungen.txtsocks}
-        Assert.Equal(werte, felder.Select(Function(feld) feld.Text))
+        Assert.Equal(werte, Felder(einstellungen).Select(Function(feld) feld.Text))
         Assert.Equal({netzwerk, proxy}, {einstellungen.chknetzwerk.Checked, einstellungen.chkproxy.Checked})
         Assert.Equal({netzwerk, proxy}, {form1.grpnetzwerk.Visible, form1.grpproxy.Visible})
     End Sub

@@ -2,12 +2,7 @@ Imports System.Net
 Imports Microsoft.Win32
 
 Public Class StartTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Forms.Form2.Close()
-        Forms.Form1.Close()
-    End Sub
+    Inherits FormTests
 
     <Fact>
     Public Sub StartLoadsSettingsListsAdaptersAndWritesTheScripts()
@@ -19,8 +14,7 @@ Public Class StartTests
 
         Dim einstellungen = Forms.Form2
         Assert.Equal({"proxy:8080", "10.0.0.5", "255.0.0.0", "10.0.0.1", "10.0.0.2", "10.0.0.3", "eth0", "localhost", "secure:443", "ftp:21", "socks:1080"},
-                     {einstellungen.txtproxy.Text, einstellungen.txtip.Text, einstellungen.txtsubnet.Text, einstellungen.txtgateway.Text, einstellungen.txtbdns.Text, einstellungen.txtadns.Text,
-                      einstellungen.txtnetzwerkadapter.Text, einstellungen.txtieproxyausnahmen.Text, einstellungen.txtsecure.Text, einstellungen.txtftp.Text, einstellungen.txtsocks.Text})
+                     Felder(einstellungen).Select(Function(feld) feld.Text))
         Assert.NotEmpty(einstellungen.ComboBoxnetzwerkadapter.Items)
         Assert.False(einstellungen.Visible)
         For Each script In {"dynamic_script.vbs", "static_script.vbs"}

@@ -36,8 +36,9 @@ Public Class UpdateServer
                 Do While reader.ReadLine() <> ""
                 Loop
                 Dim datei = Path.Combine(ordner, ziel.Substring(ziel.LastIndexOf("/"c) + 1))
-                Dim inhalt As Byte() = If(File.Exists(datei), File.ReadAllBytes(datei), New Byte() {})
-                Dim kopf = If(File.Exists(datei), "HTTP/1.1 200 OK", "HTTP/1.1 404 Not Found") & vbCrLf &
+                Dim gefunden = File.Exists(datei)
+                Dim inhalt As Byte() = If(gefunden, File.ReadAllBytes(datei), New Byte() {})
+                Dim kopf = If(gefunden, "HTTP/1.1 200 OK", "HTTP/1.1 404 Not Found") & vbCrLf &
                     "Content-Length: " & inhalt.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf
                 stream.Write(Encoding.ASCII.GetBytes(kopf), 0, kopf.Length)
                 stream.Write(inhalt, 0, inhalt.Length)
