@@ -3,13 +3,11 @@ Imports System.Reflection
 Imports Stubs
 
 Public Class UpdateTests
-    Private ReadOnly server As UpdateServer
-
     Public Sub New()
         Dim ordner = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(ordner)
         File.WriteAllText(Path.Combine(ordner, "IPundProxyWechsler11.exe"), "Version 1.1")
-        server = New UpdateServer(ordner, 0)
+        Dim server As New UpdateServer(ordner, 0)
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & server.Port)
     End Sub
 
