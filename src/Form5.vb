@@ -63,7 +63,7 @@ Public Class Form5
                 ergebnis = MsgBox("Update gefunden," & ControlChars.NewLine _
                                   & "möchten sie die Version: " & versionsnummer & " herunterladen?", MsgBoxStyle.YesNo)
                 If ergebnis = MsgBoxResult.Yes Then
-                    updatedownload(name_mit_erweiterung)
+                    If updatedownload(name_mit_erweiterung) = False Then Exit Sub
                     funden = True
                     Exit For
                 Else
@@ -116,16 +116,19 @@ Public Class Form5
 
     End Function
 
-    Private Sub updatedownload(ByVal dateiname As String)
+    Private Function updatedownload(ByVal dateiname As String) As Boolean
         Dim updatepfad As String = Application.StartupPath & "\update\"
         Try
             My.Computer.Network.DownloadFile("http://downloads.example/" & dateiname, updatepfad & dateiname, "<USERNAME>", "<PASSWORD>")
             batchzumkopierenerstellen(dateiname)
+            Return True
         Catch ex As WebException
             MsgBox("Es ist noch kein Update verfügbar!", MsgBoxStyle.Information)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
-    End Sub
+        Return False
+    End Function
 
     Sub batchzumkopierenerstellen(ByVal dateiname As String)
 
@@ -143,7 +146,7 @@ Public Class Form5
                         + "tskill " & My.Application.Info.AssemblyName & ControlChars.NewLine _
                         + "del """ & Application.StartupPath & "\" & My.Application.Info.AssemblyName & ".exe""" & ControlChars.NewLine _
                         + "Copy """ & Application.StartupPath & "\update\" & dateiname & """ """ & Application.StartupPath & "\" & My.Application.Info.AssemblyName & ".exe""" & ControlChars.NewLine _
-                        + "start " & Application.StartupPath & "\" & My.Application.Info.AssemblyName & ".exe" & ControlChars.NewLine _
+                        + "start """" """ & Application.StartupPath & "\" & My.Application.Info.AssemblyName & ".exe""" & ControlChars.NewLine _
                         + "echo msgbox""" & My.Application.Info.AssemblyName & " wurde erfolgreich aktualisiert!"">a.vbs&a.vbs&del a.vbs"
         My.Computer.FileSystem.WriteAllText(batchpfad, batchupdatetext, False)
 
