@@ -74,9 +74,9 @@ Public Class Form2
             PROXY.WriteLine()
             PROXY.Write("") 'Platzhalter für Benutzer und Passwort
             PROXY.WriteLine() 'Platzhalter für Benutzer und Passwort
-            ' This box is multiline, so a typed line break adds lines to the file and pushes
-            ' Secure, FTP and Socks off their positions.
-            PROXY.Write(txtieproxyausnahmen.Text)
+            ' This box is multiline; its lines are joined with ";", the separator of the IE bypass
+            ' list, so Secure, FTP and Socks keep their positions.
+            PROXY.Write(Join(txtieproxyausnahmen.Lines, ";"))
             PROXY.WriteLine()
             PROXY.Write(txtsecure.Text)
             PROXY.WriteLine()

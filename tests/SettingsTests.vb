@@ -41,6 +41,21 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub LineBreaksInTheExceptionsKeepTheLaterSettingsInPlace()
+        WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
+        Forms.Form1.Show()
+        Dim einstellungen = Forms.Form2
+        einstellungen.Show()
+        einstellungen.txtieproxyausnahmen.Text = "*.local" & vbCrLf & "10.*"
+        einstellungen.txtsecure.Text = "secure:443"
+
+        einstellungen.cmdsave.PerformClick()
+
+        Dim zeilen = File.ReadAllLines(Root & "\proxyip.txt")
+        Assert.Equal({"*.local;10.*", "secure:443"}, {zeilen(12), zeilen(13)})
+    End Sub
+
+    <Fact>
     Public Sub PickingAnAdapterCopiesItIntoTheTextBox()
         WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
         Forms.Form1.Show()
