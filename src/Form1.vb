@@ -114,6 +114,8 @@ Public Class Form1
         ' block points into them.
         Marshal.FreeHGlobal(options(1).dwValue1)
         Marshal.FreeHGlobal(options(2).dwValue1)
+        Marshal.FreeHGlobal(option_list.pOptions)
+        Marshal.FreeHGlobal(buffer_ptr)
 
         options = Nothing
 
@@ -169,6 +171,8 @@ Public Class Form1
         wininet_return_code = InternetSetOption(0, INTERNET_OPTION_PER_CONNECTION_OPTION, buffer_ptr, i)
 
         Marshal.FreeHGlobal(option_list.pszConnection)
+        Marshal.FreeHGlobal(option_list.pOptions)
+        Marshal.FreeHGlobal(buffer_ptr)
         options = Nothing
         i = 0
         option_list.dwOptionCount = 0
@@ -300,7 +304,7 @@ Public Class Form1
         Dim wert As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", _
       "ProxyEnable", RegistryValueKind.DWord)
         Dim proxyserver As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings", _
-      "ProxyServer", RegistryValueKind.DWord)
+      "ProxyServer", "")
         ' Puts each protocol entry on its own line, e.g. "http=a:80;https=b:443" becomes two
         ' lines.
         proxyserver = proxyserver.Replace(";", vbCrLf)
@@ -387,11 +391,12 @@ Public Class Form1
             grpproxy.Hide()
             Me.Size = New System.Drawing.Size(565, 350)
         End If
-        ' Runs after the proxy branch, so when both groups are hidden the form ends at 565 x 430.
+        ' Runs after the proxy branch; when both groups are hidden the form loses the network group's
+        ' height from the 350 of the proxy branch.
         If Form2.chknetzwerk.Checked = False Then
             grpnetzwerk.Hide()
             grpproxy.Location = New System.Drawing.Point(grpproxy.Location.X, grpproxy.Location.Y - 107)
-            Me.Size = New System.Drawing.Size(565, 430)
+            Me.Size = New System.Drawing.Size(565, If(Form2.chkproxy.Checked, 430, 350 - grpnetzwerk.Height))
         End If
     End Sub
 
