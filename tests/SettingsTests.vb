@@ -1,6 +1,14 @@
 Public Class SettingsTests
     Inherits FormTests
 
+    ''' <summary>Starts the main window with an IP address in proxyip.txt and opens the settings form.</summary>
+    Private Function EinstellungenOeffnen() As Form2
+        WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
+        Forms.Form1.Show()
+        Forms.Form2.Show()
+        Return Forms.Form2
+    End Function
+
     <Fact>
     Public Sub MenuEinstellungenOpensTheSettingsForm()
         WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
@@ -16,11 +24,8 @@ Public Class SettingsTests
     <InlineData(True, False)>
     <InlineData(False, True)>
     Public Sub SavedSettingsComeBackAndHideTheUncheckedGroup(ByVal netzwerk As Boolean, ByVal proxy As Boolean)
-        WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
+        Dim einstellungen = EinstellungenOeffnen()
         Dim form1 = Forms.Form1
-        form1.Show()
-        Dim einstellungen = Forms.Form2
-        einstellungen.Show()
         Dim werte = {"proxy:8080", "10.0.0.9", "255.255.0.0", "10.0.0.1", "10.0.0.2", "10.0.0.3", "eth1", "*.local", "secure:443", "ftp:21", "socks:1080"}
         For i = 0 To werte.Length - 1
             Felder(einstellungen)(i).Text = werte(i)
@@ -42,10 +47,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub LineBreaksInTheExceptionsKeepTheLaterSettingsInPlace()
-        WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
-        Forms.Form1.Show()
-        Dim einstellungen = Forms.Form2
-        einstellungen.Show()
+        Dim einstellungen = EinstellungenOeffnen()
         einstellungen.txtieproxyausnahmen.Text = "*.local" & vbCrLf & "10.*"
         einstellungen.txtsecure.Text = "secure:443"
 
@@ -57,10 +59,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub PickingAnAdapterCopiesItIntoTheTextBox()
-        WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
-        Forms.Form1.Show()
-        Dim einstellungen = Forms.Form2
-        einstellungen.Show()
+        Dim einstellungen = EinstellungenOeffnen()
 
         einstellungen.ComboBoxnetzwerkadapter.SelectedIndex = 0
 
