@@ -29,10 +29,10 @@ Partial Class Form1
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.FghToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EinstellungenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Über = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HilfeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DravaRixToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AufUpdatesPrüfenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.cmdieproxyan = New System.Windows.Forms.Button()
@@ -96,18 +96,18 @@ Partial Class Form1
         'ToolStripDropDownButton1
         '
         Me.ToolStripDropDownButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FghToolStripMenuItem, Me.BeendenToolStripMenuItem})
+        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EinstellungenToolStripMenuItem, Me.BeendenToolStripMenuItem})
         Me.ToolStripDropDownButton1.Image = CType(resources.GetObject("ToolStripDropDownButton1.Image"), System.Drawing.Image)
         Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
         Me.ToolStripDropDownButton1.Size = New System.Drawing.Size(51, 22)
         Me.ToolStripDropDownButton1.Text = "Menu"
         '
-        'FghToolStripMenuItem
+        'EinstellungenToolStripMenuItem
         '
-        Me.FghToolStripMenuItem.Name = "FghToolStripMenuItem"
-        Me.FghToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
-        Me.FghToolStripMenuItem.Text = "Einstellungen"
+        Me.EinstellungenToolStripMenuItem.Name = "EinstellungenToolStripMenuItem"
+        Me.EinstellungenToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
+        Me.EinstellungenToolStripMenuItem.Text = "Einstellungen"
         '
         'BeendenToolStripMenuItem
         '
@@ -118,18 +118,18 @@ Partial Class Form1
         'Über
         '
         Me.Über.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.Über.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.DravaRixToolStripMenuItem, Me.AufUpdatesPrüfenToolStripMenuItem})
+        Me.Über.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HilfeToolStripMenuItem, Me.DravaRixToolStripMenuItem, Me.AufUpdatesPrüfenToolStripMenuItem})
         Me.Über.Image = CType(resources.GetObject("Über.Image"), System.Drawing.Image)
         Me.Über.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.Über.Name = "Über"
         Me.Über.Size = New System.Drawing.Size(45, 22)
         Me.Über.Text = "Über"
         '
-        'ToolStripMenuItem2
+        'HilfeToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(177, 22)
-        Me.ToolStripMenuItem2.Text = "Hilfe"
+        Me.HilfeToolStripMenuItem.Name = "HilfeToolStripMenuItem"
+        Me.HilfeToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
+        Me.HilfeToolStripMenuItem.Text = "Hilfe"
         '
         'DravaRixToolStripMenuItem
         '
@@ -279,7 +279,7 @@ Partial Class Form1
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents FghToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EinstellungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BeendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmdieproxyan As System.Windows.Forms.Button
     Friend WithEvents grpnetzwerk As System.Windows.Forms.GroupBox
@@ -287,7 +287,7 @@ Partial Class Form1
     Friend WithEvents cmdieproxyaus As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Über As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HilfeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DravaRixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel

@@ -206,7 +206,7 @@ Public Class Form1
         End
     End Sub
 
-    Private Sub FghToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FghToolStripMenuItem.Click
+    Private Sub EinstellungenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EinstellungenToolStripMenuItem.Click
         Form2.Show()
     End Sub
 
@@ -281,7 +281,7 @@ Public Class Form1
         explorer.Navigate2("www.beispielfirma.example")
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub HilfeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HilfeToolStripMenuItem.Click
         Hilfe.Show()
     End Sub
 

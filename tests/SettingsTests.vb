@@ -14,7 +14,7 @@ Public Class SettingsTests
         WriteSettings("", "10.0.0.5", "", "", "", "", "", "", "", "1", "1")
         Forms.Form1.Show()
 
-        Forms.Form1.FghToolStripMenuItem.PerformClick()
+        Forms.Form1.EinstellungenToolStripMenuItem.PerformClick()
 
         Assert.True(Forms.Form2.Visible)
         Assert.Equal("10.0.0.5", Forms.Form2.txtip.Text)

@@ -15,7 +15,7 @@ Public Class UeberMenuTests
 
     <Fact>
     Public Sub HilfeShowsTheHelpTexts()
-        Forms.Form1.ToolStripMenuItem2.PerformClick()
+        Forms.Form1.HilfeToolStripMenuItem.PerformClick()
 
         Assert.True(Forms.Hilfe.Visible)
         Assert.Equal("Der Proxy im Internet Explorer kann im laufenden Betrieb geändert werden.", Forms.Hilfe.lblie.Text)
