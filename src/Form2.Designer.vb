@@ -42,7 +42,7 @@ Partial Class Form2
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.chkproxy = New System.Windows.Forms.CheckBox()
         Me.chknetzwerk = New System.Windows.Forms.CheckBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.cmdanzeigeanwenden = New System.Windows.Forms.Button()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
@@ -246,15 +246,15 @@ Partial Class Form2
         Me.chknetzwerk.Text = "Netzwerk"
         Me.chknetzwerk.UseVisualStyleBackColor = True
         '
-        'Button1
+        'cmdanzeigeanwenden
         '
-        Me.Button1.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Button1.Location = New System.Drawing.Point(0, 503)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(462, 35)
-        Me.Button1.TabIndex = 16
-        Me.Button1.Text = "&Anzeige anwenden"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmdanzeigeanwenden.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.cmdanzeigeanwenden.Location = New System.Drawing.Point(0, 503)
+        Me.cmdanzeigeanwenden.Name = "cmdanzeigeanwenden"
+        Me.cmdanzeigeanwenden.Size = New System.Drawing.Size(462, 35)
+        Me.cmdanzeigeanwenden.TabIndex = 16
+        Me.cmdanzeigeanwenden.Text = "&Anzeige anwenden"
+        Me.cmdanzeigeanwenden.UseVisualStyleBackColor = True
         '
         'OpenFileDialog1
         '
@@ -386,7 +386,7 @@ Partial Class Form2
         Me.ClientSize = New System.Drawing.Size(462, 560)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.cmdsave)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.cmdanzeigeanwenden)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox3)
@@ -423,7 +423,7 @@ Partial Class Form2
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents chkproxy As System.Windows.Forms.CheckBox
     Friend WithEvents chknetzwerk As System.Windows.Forms.CheckBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmdanzeigeanwenden As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel

@@ -11,7 +11,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdanzeigeanwenden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdanzeigeanwenden.Click
         ' The click saves and closes first, so the restarted program reads the new file.
         cmdsave.PerformClick()
         Application.Restart()
