@@ -3,7 +3,7 @@ Imports System.IO
 
 Public Class Form5
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Label1.Text = "Es wird nach Updates gesucht.."
         Timer1.Start()
         Timer2.Start()
@@ -28,7 +28,7 @@ Public Class Form5
         Dim name As String
         Dim zahl_in_text As Integer
         Dim version As Integer
-        Dim funden As Boolean
+        Dim gefunden As Boolean
         Dim ergebnis As MsgBoxResult
         Dim versionsnummer As String
         Dim name_mit_erweiterung As String
@@ -36,7 +36,7 @@ Public Class Form5
         version = My.Application.Info.Version.Major & My.Application.Info.Version.Minor
         name = My.Application.Info.AssemblyName
 
-        funden = False
+        gefunden = False
         For zahl As Integer = version + 1 To 99
 
             zahl_in_text = zahl
@@ -64,7 +64,7 @@ Public Class Form5
                                   & "möchten sie die Version: " & versionsnummer & " herunterladen?", MsgBoxStyle.YesNo)
                 If ergebnis = MsgBoxResult.Yes Then
                     If updatedownload(name_mit_erweiterung) = False Then Exit Sub
-                    funden = True
+                    gefunden = True
                     Exit For
                 Else
                     Exit Sub
@@ -73,7 +73,7 @@ Public Class Form5
         Next
         Application.DoEvents()
 
-        If funden = True Then
+        If gefunden = True Then
             ergebnis = MsgBox("Update wurde heruntergeladen, möchten sie das Update installieren?", MsgBoxStyle.YesNo)
             If ergebnis = MsgBoxResult.Yes Then
                 Process.Start(Application.StartupPath & "\update\copy.bat")
