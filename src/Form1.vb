@@ -211,7 +211,7 @@ Public Class Form1
     End Sub
 
     Private Sub cmdieproxyan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdieproxyan.Click
-        Dim Datei1 As Object = FreeFile()
+        Dim Datei1 As Integer = FreeFile()
         Dim strprox As String
         Dim ProxyString As String
         Dim secure As String
@@ -220,7 +220,7 @@ Public Class Form1
 
         ' Only the first line of proxyip.txt, the proxy server, is read here.
         FileOpen(Datei1, path & "\proxyip.txt", OpenMode.Input)
-        Dim line As Object
+        Dim line As String
 
         line = LineInput(Datei1)
         strprox = line
@@ -315,9 +315,9 @@ Public Class Form1
     End Sub
 
     Public Sub einstellungenladen()
-        Dim Datei1 As Object = FreeFile()
+        Dim Datei1 As Integer = FreeFile()
         FileOpen(Datei1, path & "\proxyip.txt", OpenMode.Input)
-        Dim line As Object
+        Dim line As String
 
         line = LineInput(Datei1)
         Form2.txtproxy.Text = line
