@@ -69,7 +69,7 @@ Public Class Form1
         ' array behind it.
         i = Len(option_list)
         option_list.dwSize = Len(option_list)
-        str_conn_name = StrConv(conn_name & vbNullChar, Microsoft.VisualBasic.vbStrConv.None)
+        str_conn_name = conn_name & vbNullChar
         option_list.pszConnection = Marshal.StringToHGlobalAnsi(str_conn_name)
         option_list.dwOptionCount = 3
 
@@ -78,11 +78,11 @@ Public Class Form1
         options(0).dwValue1 = PROXY_TYPE_DIRECT Or PROXY_TYPE_PROXY
 
         options(1).dwOption = INTERNET_PER_CONN_PROXY_SERVER
-        str_proxy_full_addr = StrConv(proxy_full_addr & vbNullChar, Microsoft.VisualBasic.vbStrConv.None)
+        str_proxy_full_addr = proxy_full_addr & vbNullChar
         options(1).dwValue1 = Marshal.StringToHGlobalAnsi(str_proxy_full_addr)
 
         options(2).dwOption = INTERNET_PER_CONN_PROXY_BYPASS
-        str_proxy_bypass = StrConv(Ausnahmenliste & vbNullChar, Microsoft.VisualBasic.vbStrConv.None)
+        str_proxy_bypass = Ausnahmenliste & vbNullChar
         options(2).dwValue1 = Marshal.StringToHGlobalAnsi(str_proxy_bypass)
 
         ' One option is 12 bytes, so the block is 36 bytes with entries at offsets 0, 12 and 24.
@@ -149,7 +149,7 @@ Public Class Form1
 
         i = Len(option_list)
         option_list.dwSize = Len(option_list)
-        str_conn_name = StrConv(conn_name & vbNullChar, Microsoft.VisualBasic.vbStrConv.None)
+        str_conn_name = conn_name & vbNullChar
         option_list.pszConnection = Marshal.StringToHGlobalAnsi(str_conn_name)
         option_list.dwOptionCount = 1
 
